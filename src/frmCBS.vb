@@ -1,0 +1,3 @@
+Public Class frmCBS
+
+End Class

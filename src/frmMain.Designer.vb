@@ -1,0 +1,78 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lstFile = New System.Windows.Forms.ListBox()
+        Me.lblFileLocation = New System.Windows.Forms.Label()
+        Me.cbCommands5 = New System.Windows.Forms.ComboBox()
+        Me.cbCommands6 = New System.Windows.Forms.ComboBox()
+        Me.SuspendLayout()
+        '
+        'lstFile
+        '
+        Me.lstFile.FormattingEnabled = True
+        Me.lstFile.Location = New System.Drawing.Point(12, 12)
+        Me.lstFile.Name = "lstFile"
+        Me.lstFile.Size = New System.Drawing.Size(460, 290)
+        Me.lstFile.TabIndex = 0
+        '
+        'cbCommands5
+        '
+        Me.cbCommands5.FormattingEnabled = True
+        Me.cbCommands5.Location = New System.Drawing.Point(12, 312)
+        Me.cbCommands5.Name = "cbCommands5"
+        Me.cbCommands5.Size = New System.Drawing.Size(150, 21)
+        Me.cbCommands5.TabIndex = 1
+        '
+        'cbCommands6
+        '
+        Me.cbCommands6.FormattingEnabled = True
+        Me.cbCommands6.Location = New System.Drawing.Point(168, 312)
+        Me.cbCommands6.Name = "cbCommands6"
+        Me.cbCommands6.Size = New System.Drawing.Size(150, 21)
+        Me.cbCommands6.TabIndex = 2
+        '
+        'lblFileLocation
+        '
+        Me.lblFileLocation.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.lblFileLocation.Location = New System.Drawing.Point(0, 378)
+        Me.lblFileLocation.Name = "lblFileLocation"
+        Me.lblFileLocation.Size = New System.Drawing.Size(484, 23)
+        Me.lblFileLocation.TabIndex = 3
+        '
+        'frmMain
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(484, 401)
+        Me.Controls.Add(Me.cbCommands6)
+        Me.Controls.Add(Me.cbCommands5)
+        Me.Controls.Add(Me.lstFile)
+        Me.Controls.Add(Me.lblFileLocation)
+        Me.Name = "frmMain"
+        Me.Text = "Bind Manager"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lstFile As System.Windows.Forms.ListBox
+    Friend WithEvents lblFileLocation As System.Windows.Forms.Label
+    Friend WithEvents cbCommands5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbCommands6 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,7 @@
+Public Class frmMain
+
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        frmMain_CheckFileLocation()
+    End Sub
+
+End Class

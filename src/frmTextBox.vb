@@ -1,0 +1,3 @@
+Public Class frmTextBox
+
+End Class

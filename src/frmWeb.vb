@@ -1,0 +1,3 @@
+Public Class frmWeb
+
+End Class
