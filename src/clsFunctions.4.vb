@@ -249,10 +249,9 @@ Partial Module clsFunctions
                                         End Select
                                 End Select
                         End Select
-                    ' With command3 unticked, command2 decides the separator. This branch never
-                    ' looks at command1.
+                    ' With command3 unticked, command1 or command2 decides the separator.
                     Case False
-                        Select Case command2
+                        Select Case command1 Or command2
                             Case True
                                 Select Case cbText4
                                     Case "echo"
@@ -273,7 +272,7 @@ Partial Module clsFunctions
                                     Case Else
                                         TheBind = TheBind & ";" & cbText4 & """"
                                 End Select
-                            ' Neither command2 nor command3 is ticked, so this branch opens the
+                            ' No earlier command is ticked, so this branch opens the
                             ' quote before the fourth command and closes it in the same step.
                             Case False
                                 Select Case cbText4

@@ -24,6 +24,8 @@ Partial Class frmCBS
         Me.cbCommands2 = New System.Windows.Forms.ComboBox()
         Me.cbCommands3 = New System.Windows.Forms.ComboBox()
         Me.cbCommands4 = New System.Windows.Forms.ComboBox()
+        Me.btnAddToFile = New System.Windows.Forms.Button()
+        Me.btnShow = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'cbKey1
@@ -33,6 +35,7 @@ Partial Class frmCBS
         Me.cbKey1.Name = "cbKey1"
         Me.cbKey1.Size = New System.Drawing.Size(260, 21)
         Me.cbKey1.TabIndex = 0
+        Me.cbKey1.Text = "Select Key"
         '
         'cbCommands1
         '
@@ -41,6 +44,7 @@ Partial Class frmCBS
         Me.cbCommands1.Name = "cbCommands1"
         Me.cbCommands1.Size = New System.Drawing.Size(260, 21)
         Me.cbCommands1.TabIndex = 1
+        Me.cbCommands1.Text = "Select Command"
         '
         'cbCommands2
         '
@@ -49,6 +53,7 @@ Partial Class frmCBS
         Me.cbCommands2.Name = "cbCommands2"
         Me.cbCommands2.Size = New System.Drawing.Size(260, 21)
         Me.cbCommands2.TabIndex = 2
+        Me.cbCommands2.Text = "Select Command"
         '
         'cbCommands3
         '
@@ -57,6 +62,7 @@ Partial Class frmCBS
         Me.cbCommands3.Name = "cbCommands3"
         Me.cbCommands3.Size = New System.Drawing.Size(260, 21)
         Me.cbCommands3.TabIndex = 3
+        Me.cbCommands3.Text = "Select Command"
         '
         'cbCommands4
         '
@@ -65,12 +71,33 @@ Partial Class frmCBS
         Me.cbCommands4.Name = "cbCommands4"
         Me.cbCommands4.Size = New System.Drawing.Size(260, 21)
         Me.cbCommands4.TabIndex = 4
+        Me.cbCommands4.Text = "Select Command"
+        '
+        'btnAddToFile
+        '
+        Me.btnAddToFile.Location = New System.Drawing.Point(12, 162)
+        Me.btnAddToFile.Name = "btnAddToFile"
+        Me.btnAddToFile.Size = New System.Drawing.Size(127, 23)
+        Me.btnAddToFile.TabIndex = 5
+        Me.btnAddToFile.Text = "Add To File"
+        Me.btnAddToFile.UseVisualStyleBackColor = True
+        '
+        'btnShow
+        '
+        Me.btnShow.Location = New System.Drawing.Point(145, 162)
+        Me.btnShow.Name = "btnShow"
+        Me.btnShow.Size = New System.Drawing.Size(127, 23)
+        Me.btnShow.TabIndex = 6
+        Me.btnShow.Text = "Show"
+        Me.btnShow.UseVisualStyleBackColor = True
         '
         'frmCBS
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 200)
+        Me.Controls.Add(Me.btnShow)
+        Me.Controls.Add(Me.btnAddToFile)
         Me.Controls.Add(Me.cbCommands4)
         Me.Controls.Add(Me.cbCommands3)
         Me.Controls.Add(Me.cbCommands2)
@@ -86,4 +113,6 @@ Partial Class frmCBS
     Friend WithEvents cbCommands2 As System.Windows.Forms.ComboBox
     Friend WithEvents cbCommands3 As System.Windows.Forms.ComboBox
     Friend WithEvents cbCommands4 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAddToFile As System.Windows.Forms.Button
+    Friend WithEvents btnShow As System.Windows.Forms.Button
 End Class

@@ -23,6 +23,7 @@ Partial Class frmMain
         Me.lblFileLocation = New System.Windows.Forms.Label()
         Me.cbCommands5 = New System.Windows.Forms.ComboBox()
         Me.cbCommands6 = New System.Windows.Forms.ComboBox()
+        Me.btnCreateBind = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'lstFile
@@ -49,6 +50,15 @@ Partial Class frmMain
         Me.cbCommands6.Size = New System.Drawing.Size(150, 21)
         Me.cbCommands6.TabIndex = 2
         '
+        'btnCreateBind
+        '
+        Me.btnCreateBind.Location = New System.Drawing.Point(12, 342)
+        Me.btnCreateBind.Name = "btnCreateBind"
+        Me.btnCreateBind.Size = New System.Drawing.Size(110, 23)
+        Me.btnCreateBind.TabIndex = 5
+        Me.btnCreateBind.Text = "Create Bind..."
+        Me.btnCreateBind.UseVisualStyleBackColor = True
+        '
         'lblFileLocation
         '
         Me.lblFileLocation.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -62,6 +72,7 @@ Partial Class frmMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(484, 401)
+        Me.Controls.Add(Me.btnCreateBind)
         Me.Controls.Add(Me.cbCommands6)
         Me.Controls.Add(Me.cbCommands5)
         Me.Controls.Add(Me.lstFile)
@@ -75,4 +86,5 @@ Partial Class frmMain
     Friend WithEvents lblFileLocation As System.Windows.Forms.Label
     Friend WithEvents cbCommands5 As System.Windows.Forms.ComboBox
     Friend WithEvents cbCommands6 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnCreateBind As System.Windows.Forms.Button
 End Class

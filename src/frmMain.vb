@@ -4,4 +4,8 @@ Public Class frmMain
         frmMain_CheckFileLocation()
     End Sub
 
+    Private Sub btnCreateBind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateBind.Click
+        frmCBS.Show()
+    End Sub
+
 End Class
