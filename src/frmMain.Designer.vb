@@ -24,6 +24,8 @@ Partial Class frmMain
         Me.cbCommands5 = New System.Windows.Forms.ComboBox()
         Me.cbCommands6 = New System.Windows.Forms.ComboBox()
         Me.btnCreateBind = New System.Windows.Forms.Button()
+        Me.btnAdd = New System.Windows.Forms.Button()
+        Me.btnShow = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'lstFile
@@ -37,18 +39,40 @@ Partial Class frmMain
         'cbCommands5
         '
         Me.cbCommands5.FormattingEnabled = True
+        Me.cbCommands5.Items.AddRange(New Object() {"exec", "echo", "connect", "password", "Custom..."})
         Me.cbCommands5.Location = New System.Drawing.Point(12, 312)
         Me.cbCommands5.Name = "cbCommands5"
         Me.cbCommands5.Size = New System.Drawing.Size(150, 21)
         Me.cbCommands5.TabIndex = 1
+        Me.cbCommands5.Text = "Select Command"
         '
         'cbCommands6
         '
         Me.cbCommands6.FormattingEnabled = True
+        Me.cbCommands6.Items.AddRange(New Object() {"exec", "echo", "connect", "password", "Custom..."})
         Me.cbCommands6.Location = New System.Drawing.Point(168, 312)
         Me.cbCommands6.Name = "cbCommands6"
         Me.cbCommands6.Size = New System.Drawing.Size(150, 21)
         Me.cbCommands6.TabIndex = 2
+        Me.cbCommands6.Text = "Select Command"
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Location = New System.Drawing.Point(324, 311)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(71, 23)
+        Me.btnAdd.TabIndex = 3
+        Me.btnAdd.Text = "Add"
+        Me.btnAdd.UseVisualStyleBackColor = True
+        '
+        'btnShow
+        '
+        Me.btnShow.Location = New System.Drawing.Point(401, 311)
+        Me.btnShow.Name = "btnShow"
+        Me.btnShow.Size = New System.Drawing.Size(71, 23)
+        Me.btnShow.TabIndex = 4
+        Me.btnShow.Text = "Show"
+        Me.btnShow.UseVisualStyleBackColor = True
         '
         'btnCreateBind
         '
@@ -65,13 +89,15 @@ Partial Class frmMain
         Me.lblFileLocation.Location = New System.Drawing.Point(0, 378)
         Me.lblFileLocation.Name = "lblFileLocation"
         Me.lblFileLocation.Size = New System.Drawing.Size(484, 23)
-        Me.lblFileLocation.TabIndex = 3
+        Me.lblFileLocation.TabIndex = 6
         '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(484, 401)
+        Me.Controls.Add(Me.btnShow)
+        Me.Controls.Add(Me.btnAdd)
         Me.Controls.Add(Me.btnCreateBind)
         Me.Controls.Add(Me.cbCommands6)
         Me.Controls.Add(Me.cbCommands5)
@@ -87,4 +113,6 @@ Partial Class frmMain
     Friend WithEvents cbCommands5 As System.Windows.Forms.ComboBox
     Friend WithEvents cbCommands6 As System.Windows.Forms.ComboBox
     Friend WithEvents btnCreateBind As System.Windows.Forms.Button
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents btnShow As System.Windows.Forms.Button
 End Class
