@@ -26,6 +26,9 @@ Partial Class frmMain
         Me.btnCreateBind = New System.Windows.Forms.Button()
         Me.btnAdd = New System.Windows.Forms.Button()
         Me.btnShow = New System.Windows.Forms.Button()
+        Me.btnSave = New System.Windows.Forms.Button()
+        Me.btnWebsite = New System.Windows.Forms.Button()
+        Me.sfdFile = New System.Windows.Forms.SaveFileDialog()
         Me.SuspendLayout()
         '
         'lstFile
@@ -83,19 +86,43 @@ Partial Class frmMain
         Me.btnCreateBind.Text = "Create Bind..."
         Me.btnCreateBind.UseVisualStyleBackColor = True
         '
+        'btnSave
+        '
+        Me.btnSave.Location = New System.Drawing.Point(324, 342)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(71, 23)
+        Me.btnSave.TabIndex = 6
+        Me.btnSave.Text = "Save"
+        Me.btnSave.UseVisualStyleBackColor = True
+        '
+        'btnWebsite
+        '
+        Me.btnWebsite.Location = New System.Drawing.Point(401, 342)
+        Me.btnWebsite.Name = "btnWebsite"
+        Me.btnWebsite.Size = New System.Drawing.Size(71, 23)
+        Me.btnWebsite.TabIndex = 7
+        Me.btnWebsite.Text = "Website"
+        Me.btnWebsite.UseVisualStyleBackColor = True
+        '
+        'sfdFile
+        '
+        Me.sfdFile.Filter = "Config files (*.cfg)|*.cfg"
+        '
         'lblFileLocation
         '
         Me.lblFileLocation.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.lblFileLocation.Location = New System.Drawing.Point(0, 378)
         Me.lblFileLocation.Name = "lblFileLocation"
         Me.lblFileLocation.Size = New System.Drawing.Size(484, 23)
-        Me.lblFileLocation.TabIndex = 6
+        Me.lblFileLocation.TabIndex = 8
         '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(484, 401)
+        Me.Controls.Add(Me.btnWebsite)
+        Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnShow)
         Me.Controls.Add(Me.btnAdd)
         Me.Controls.Add(Me.btnCreateBind)
@@ -115,4 +142,7 @@ Partial Class frmMain
     Friend WithEvents btnCreateBind As System.Windows.Forms.Button
     Friend WithEvents btnAdd As System.Windows.Forms.Button
     Friend WithEvents btnShow As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnWebsite As System.Windows.Forms.Button
+    Friend WithEvents sfdFile As System.Windows.Forms.SaveFileDialog
 End Class

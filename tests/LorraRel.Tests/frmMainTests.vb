@@ -5,6 +5,7 @@ Public Class frmMainTests
         Run(Sub()
                 Forms.frmMain.Show()
                 Assert.Equal("No File To Save To!!!!", Forms.frmMain.lblFileLocation.Text)
+                Assert.Equal("Bind Manager - vDev - By: DevTeam", Forms.frmMain.Text)
             End Sub)
     End Sub
 
@@ -67,6 +68,29 @@ Public Class frmMainTests
                 Forms.frmMain.btnAdd.PerformClick()
                 Assert.Equal({"say hello there;kill"}, Forms.frmMain.lstFile.Items.Cast(Of String))
             End Sub)
+    End Sub
+    <Fact>
+    Sub SaveWritesTheListToTheChosenFileInOrder()
+        Dim path As String = IO.Path.GetTempFileName()
+        Run(Sub()
+                Forms.frmMain.Show()
+                Forms.frmMain.lstFile.Items.AddRange({"bind F1 ""+jump""", "exec autoexec;kill"})
+                Forms.frmMain.lblFileLocation.Text = path
+                Forms.frmMain.btnSave.PerformClick()
+            End Sub)
+        Assert.Equal({"bind F1 ""+jump""", "exec autoexec;kill"}, IO.File.ReadAllLines(path))
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Sub NewAddressOpensTheWebWindowWithItsTitle()
+        Dim page As String = IO.Path.GetTempFileName()
+        Run(Sub()
+                frmWeb_NewAddress(New Uri(page).AbsoluteUri, "Help")
+                Assert.Equal("Help - Bind Manager - vDev - By: DevTeam - http://bindmanager.example", Forms.frmWeb.Text)
+                Assert.True(Forms.frmWeb.Visible)
+            End Sub)
+        IO.File.Delete(page)
     End Sub
 
 End Class
