@@ -32,9 +32,9 @@ Module UI
     End Sub
 
     'Answers the next dialogs in turn: an answer goes into the dialog's TextBox (an InputBox),
-    'then its OK button is clicked. The prompts seen are added to the returned list.
+    'then its OK button is clicked. The title of each dialog answered is added to the returned list.
     Function Answer(ParamArray answers As String()) As List(Of String)
-        Dim prompts As New List(Of String)
+        Dim titles As New List(Of String)
         Dim queue As New Queue(Of String)(answers)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
@@ -43,18 +43,16 @@ Module UI
                 If dialog.GetType().Assembly Is GetType(Global.LorraRel.frmMain).Assembly Then Exit Sub
                 If queue.Count = 1 Then timer.Stop()
                 Dim text As String = queue.Dequeue()
-                Dim prompt As String = ""
                 Dim ok As Button = Nothing
                 For Each c As Control In All(dialog)
                     If TypeOf c Is TextBox Then c.Text = text
-                    If TypeOf c Is Label Then prompt &= c.Text
                     If TypeOf c Is Button AndAlso c.Text = "OK" Then ok = c
                 Next
-                prompts.Add(prompt)
+                titles.Add(dialog.Text)
                 ok.PerformClick()
             End Sub
         timer.Start()
-        Return prompts
+        Return titles
     End Function
 
     Private Function All(ByVal parent As Control) As List(Of Control)

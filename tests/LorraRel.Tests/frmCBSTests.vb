@@ -41,9 +41,9 @@ Public Class frmCBSTests
     Sub AKeyNotChosenOrNotValidAddsNothing(ByVal key As String)
         Run(Sub()
                 Fill(key, "+jump")
-                Dim prompts = Answer("")
+                Dim dialogs = Answer("")
                 Forms.frmCBS.btnAddToFile.PerformClick()
-                Assert.Single(prompts)
+                Assert.Single(dialogs)
                 Assert.Empty(Forms.frmMain.lstFile.Items)
             End Sub)
     End Sub
