@@ -9,7 +9,7 @@ Partial Module clsFunctions
         ' in twice. cbCommands1 gets only the 44 equip_model entries, counting the one above. The
         ' other three pickers never get a model command.
         frmCBS.cbCommands1.Items.Add("equip_model Alyx")              'no Category
-        frmCBS.cbCommands1.Items.Add("equip_model Aower Armor Outcast")            'no Category
+        frmCBS.cbCommands1.Items.Add("equip_model Power Armor Outcast")            'no Category
         frmCBS.cbCommands1.Items.Add("equip_model Batman")             'no Category
         frmCBS.cbCommands1.Items.Add("equip_model Billy")              'no Category
         frmCBS.cbCommands1.Items.Add("equip_model Doctor breen")        'no Category
@@ -155,7 +155,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands2.Items.Add("equip_hat Cone Head")            'no Category
         frmCBS.cbCommands2.Items.Add("equip_hat Creeper Hat")          'no Category
         frmCBS.cbCommands2.Items.Add("equip_hat Deadmau5 hat")         'no Category
-        frmCBS.cbCommands2.Items.Add("equip_hat Deal Eith It")         'no Category
+        frmCBS.cbCommands2.Items.Add("equip_hat Deal With It")         'no Category
         frmCBS.cbCommands2.Items.Add("equip_hat Explosive Barrel")     'no Category
         frmCBS.cbCommands2.Items.Add("equip_hat Fedora")               'no Category
         frmCBS.cbCommands2.Items.Add("equip_hat Guy Fawkes Mask")      'no Category
@@ -201,7 +201,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands2.Items.Add("equip_trail Lifepunch Logo")     'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail LOLOLO")             'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Mario Hat Trail")    'no Category
-        frmCBS.cbCommands2.Items.Add("equip_trail Minecraf Dirt")      'no Category
+        frmCBS.cbCommands2.Items.Add("equip_trail Minecraft Dirt")     'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Minecraft Brick")    'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Minecraft Cobblestone") 'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Minecraft Diamond")  'no Category
@@ -209,7 +209,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands2.Items.Add("equip_trail Minecraft Grass")    'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Minecraft TNT")      'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Minecraft Track")    'no Category
-        frmCBS.cbCommands2.Items.Add("equip_trail Mnecraft Wood")      'no Category
+        frmCBS.cbCommands2.Items.Add("equip_trail Minecraft Wood")     'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Ninja")              'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail One Up Trail")       'no Category
         frmCBS.cbCommands2.Items.Add("equip_trail Orange Beam")        'no Category
@@ -422,7 +422,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands3.Items.Add("equip_hat Cone Head")            'no Category
         frmCBS.cbCommands3.Items.Add("equip_hat Creeper Hat")          'no Category
         frmCBS.cbCommands3.Items.Add("equip_hat Deadmau5 hat")         'no Category
-        frmCBS.cbCommands3.Items.Add("equip_hat Deal Eith It")         'no Category
+        frmCBS.cbCommands3.Items.Add("equip_hat Deal With It")         'no Category
         frmCBS.cbCommands3.Items.Add("equip_hat Explosive Barrel")     'no Category
         frmCBS.cbCommands3.Items.Add("equip_hat Fedora")               'no Category
         frmCBS.cbCommands3.Items.Add("equip_hat Guy Fawkes Mask")      'no Category
@@ -468,7 +468,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands3.Items.Add("equip_trail Lifepunch Logo")     'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail LOLOLO")             'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Mario Hat Trail")    'no Category
-        frmCBS.cbCommands3.Items.Add("equip_trail Minecraf Dirt")      'no Category
+        frmCBS.cbCommands3.Items.Add("equip_trail Minecraft Dirt")     'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Minecraft Brick")    'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Minecraft Cobblestone") 'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Minecraft Diamond")  'no Category
@@ -476,7 +476,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands3.Items.Add("equip_trail Minecraft Grass")    'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Minecraft TNT")      'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Minecraft Track")    'no Category
-        frmCBS.cbCommands3.Items.Add("equip_trail Mnecraft Wood")      'no Category
+        frmCBS.cbCommands3.Items.Add("equip_trail Minecraft Wood")     'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Ninja")              'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail One Up Trail")       'no Category
         frmCBS.cbCommands3.Items.Add("equip_trail Orange Beam")        'no Category
@@ -681,7 +681,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands4.Items.Add("equip_hat Cone Head")            'no Category
         frmCBS.cbCommands4.Items.Add("equip_hat Creeper Hat")          'no Category
         frmCBS.cbCommands4.Items.Add("equip_hat Deadmau5 hat")         'no Category
-        frmCBS.cbCommands4.Items.Add("equip_hat Deal Eith It")         'no Category
+        frmCBS.cbCommands4.Items.Add("equip_hat Deal With It")         'no Category
         frmCBS.cbCommands4.Items.Add("equip_hat Explosive Barrel")     'no Category
         frmCBS.cbCommands4.Items.Add("equip_hat Fedora")               'no Category
         frmCBS.cbCommands4.Items.Add("equip_hat Guy Fawkes Mask")      'no Category
@@ -727,7 +727,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands4.Items.Add("equip_trail Lifepunch Logo")     'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail LOLOLO")             'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Mario Hat Trail")    'no Category
-        frmCBS.cbCommands4.Items.Add("equip_trail Minecraf Dirt")      'no Category
+        frmCBS.cbCommands4.Items.Add("equip_trail Minecraft Dirt")     'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Minecraft Brick")    'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Minecraft Cobblestone") 'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Minecraft Diamond")  'no Category
@@ -735,7 +735,7 @@ Partial Module clsFunctions
         frmCBS.cbCommands4.Items.Add("equip_trail Minecraft Grass")    'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Minecraft TNT")      'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Minecraft Track")    'no Category
-        frmCBS.cbCommands4.Items.Add("equip_trail Mnecraft Wood")      'no Category
+        frmCBS.cbCommands4.Items.Add("equip_trail Minecraft Wood")     'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Ninja")              'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail One Up Trail")       'no Category
         frmCBS.cbCommands4.Items.Add("equip_trail Orange Beam")        'no Category

@@ -19,7 +19,6 @@ Partial Module clsFunctions
             .cbKey1.Items.Add("F")
             .cbKey1.Items.Add("G")
             .cbKey1.Items.Add("H")
-            .cbKey1.Items.Add("F")
             .cbKey1.Items.Add("I")
             .cbKey1.Items.Add("J")
             .cbKey1.Items.Add("K")
@@ -48,7 +47,6 @@ Partial Module clsFunctions
             .cbKey1.Items.Add("7")
             .cbKey1.Items.Add("8")
             .cbKey1.Items.Add("9")
-            .cbKey1.Items.Add("0")
             ' Punctuation keys are single characters. A backslash needs no escaping, because
             ' Visual Basic string literals escape only double quotes.
             .cbKey1.Items.Add("`")
@@ -92,7 +90,7 @@ Partial Module clsFunctions
             .cbKey1.Items.Add("HOME")
             .cbKey1.Items.Add("END")
             .cbKey1.Items.Add("PGUP")
-            .cbKey1.Items.Add("PGDOWN")
+            .cbKey1.Items.Add("PGDN")
             .cbKey1.Items.Add("MWHEELUP")
             .cbKey1.Items.Add("MWHEELDOWN")
             .cbKey1.Items.Add("MOUSE1")

@@ -19,6 +19,9 @@ Public Class frmCBSTests
                 Fill("F1", "+jump", "say")
                 Assert.Contains("+jump", Forms.frmCBS.cbCommands4.Items.Cast(Of String))
                 Assert.Contains("F1", Forms.frmCBS.cbKey1.Items.Cast(Of String))
+                For Each entry In {"use gg_xm1014", "equip_hat Deal With It", "equip_model Power Armor Outcast", "equip_trail Minecraft Dirt", "equip_trail Minecraft Wood"}
+                    Assert.Contains(entry, Forms.frmCBS.cbCommands4.Items.Cast(Of String))
+                Next
                 Answer("hi")
                 Forms.frmCBS.btnAddToFile.PerformClick()
                 Assert.Equal({"bind F1 ""+jump;say hi"""}, Forms.frmMain.lstFile.Items.Cast(Of String))
@@ -45,6 +48,20 @@ Public Class frmCBSTests
                 Forms.frmCBS.btnAddToFile.PerformClick()
                 Assert.Single(dialogs)
                 Assert.Empty(Forms.frmMain.lstFile.Items)
+            End Sub)
+    End Sub
+
+    'A keypad key typed in, and an arrow key from the list, are valid keys. Answer closes the
+    'MsgBox that a refused key would open.
+    <Theory>
+    <InlineData("KP_DOWNARROW")>
+    <InlineData("UPARROW")>
+    Sub KeypadAndArrowKeysMakeABind(ByVal key As String)
+        Run(Sub()
+                Fill(key, "+jump")
+                Answer("")
+                Forms.frmCBS.btnAddToFile.PerformClick()
+                Assert.Equal({"bind " & key & " ""+jump"""}, Forms.frmMain.lstFile.Items.Cast(Of String))
             End Sub)
     End Sub
 

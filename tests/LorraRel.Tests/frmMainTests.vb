@@ -26,6 +26,18 @@ Public Class frmMainTests
             End Sub)
     End Sub
 
+    'Known commands typed into slot 1 are kept in front of slot 2.
+    <Theory>
+    <InlineData("use jb_awp")>
+    <InlineData("equip_hat Santa Hat")>
+    Sub ATypedKnownCommandInSlot1StaysInTheLine(ByVal command As String)
+        Run(Sub()
+                Slots(command, "kill")
+                Forms.frmMain.btnAdd.PerformClick()
+                Assert.Equal({command & ";kill"}, Forms.frmMain.lstFile.Items.Cast(Of String))
+            End Sub)
+    End Sub
+
     <Fact>
     Sub ShowPutsTheSlotLineInTheTextWindow()
         Run(Sub()
