@@ -7,7 +7,6 @@ Partial Module clsFunctions
     ''' was.
     ''' </summary>
     Public Sub frmMain_AddTo_NonKey(ByVal list)
-        Dim BoolForTest As Boolean = True
         cbCommand(frmMain.cbCommands5.Text, "frmMain.cbCommands5")
         cbCommand(frmMain.cbCommands6.Text, "frmMain.cbCommands6")
         cbKey_Command_Test(frmMain.cbCommands5.Text)
@@ -25,11 +24,10 @@ Partial Module clsFunctions
                 frmMain.cbCommands6.BackColor = Color.Red
             Else
                 frmMain.cbCommands6.BackColor = Color.White
-                ' BoolForTest is always True, so this block runs only when frmMainCommand05 is
-                ' True. If neither flag is True, TheBind keeps the value it held from the previous
-                ' call.
+                ' This block runs only when frmMainCommand05 is True. If neither flag is True,
+                ' TheBind keeps the value it held from the previous call.
                 Select Case frmMainCommand05
-                    Case BoolForTest
+                    Case True
                         Select Case frmMain.cbCommands5.Text
                             Case "exec"
                                 Info_Grab_IB("Please enter what you would like the 'exec' command to execute. No Spaces!", "Getting Text", "", True, "Failed to get text. Please try again!", "ERROR")
@@ -56,7 +54,7 @@ Partial Module clsFunctions
                 End Select
 
                 Select Case frmMainCommand06
-                    Case BoolForTest
+                    Case True
                         ' With slot 1 unused, slot 2 replaces TheBind instead of being appended to
                         ' it.
                         If frmMainCommand05 = False Then
