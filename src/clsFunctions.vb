@@ -25,10 +25,9 @@ Module clsFunctions
         End If
     End Sub
 
-    Function pause(sec As Integer)
-        ' TickCount counts milliseconds, so sec is taken as milliseconds: pause(500) waits about
-        ' half a second.
-        Dim expire As Double = System.Environment.TickCount + sec
+    Function pause(milliseconds As Integer)
+        ' TickCount counts milliseconds: pause(500) waits about half a second.
+        Dim expire As Double = System.Environment.TickCount + milliseconds
         Do While System.Environment.TickCount < expire
             Threading.Thread.Sleep(1)
             ' DoEvents keeps the window painting and answering input during the wait. The 1 ms
