@@ -81,6 +81,7 @@ Public Class frmMainTests
                 Assert.Equal({"say hello there;kill"}, Forms.frmMain.lstFile.Items.Cast(Of String))
             End Sub)
     End Sub
+
     <Fact>
     Sub SaveWritesTheListToTheChosenFileInOrder()
         Dim path As String = IO.Path.GetTempFileName()
